@@ -20,10 +20,9 @@ Public Class Form1
         Dim truncateFromRight As Boolean = (cmbSide.SelectedItem.ToString() = "Right")
 
         If chkLineByLine.Checked Then
-            Dim lines() As String = txtInput.Lines
             Dim result As New List(Of String)()
 
-            For Each line In lines
+            For Each line In txtInput.Lines
                 result.Add(TruncateLine(line, maxLength, indicator, truncateFromRight))
             Next
 
